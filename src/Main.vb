@@ -535,6 +535,15 @@ Public Class Main
         End If
     End Sub
 
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If DPS.TextLength = 0 Then
+            Exit Sub
+        Else
+            DPS.SelectAll()
+            Clipboard.SetText(DPS.SelectedText)
+        End If
+    End Sub
+
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Switching tabs always collapses the help panel.
         Me.Width = 468
