@@ -393,7 +393,7 @@ Public Class Main
             ' only once those buttons are shown.
             MsgBox("Please enter a name.")
             Exit Sub
-        ElseIf WCComboColors.Items.Contains(WCComboColors.Text) = True Then
+        ElseIf HASHTABLE.ContainsKey(WCComboColors.Text) = True Then
             MsgBox("The name: '" + WCComboColors.Text + "' already exsist.")
             Exit Sub
         Else
