@@ -116,12 +116,12 @@ Public Class Main
     Private Sub HexToColor_TextChanged(sender As System.Object, e As System.EventArgs) Handles HexToColor.TextChanged
         If HexToColor.TextLength > 6 Then
             'max size
-            HexToColor.Text = HexToColor.TextLength - 2
+            HexToColor.Text = HexToColor.Text.Substring(0, 6)
         End If
 
-        ' Only a full six-digit entry is converted, read as opaque "#RRGGBB"; shorter entries
-        ' leave the current colour as it is.
-        If HexToColor.TextLength = 6 Then
+        ' Only a full entry of six hex digits is converted, read as opaque "#RRGGBB"; shorter
+        ' entries, or ones with another character, leave the current colour as it is.
+        If HexToColor.TextLength = 6 AndAlso Integer.TryParse(HexToColor.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, 0) Then
             ColorBox.BackColor = Drawing.ColorTranslator.FromHtml("#" & HexToColor.Text)
         End If
     End Sub

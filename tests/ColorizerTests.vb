@@ -30,11 +30,16 @@ Public Class ColorizerTests
     End Sub
 
     <Test>
-    Public Sub SixHexDigitsSetTheColourAndFewerLeaveIt()
+    Public Sub SixHexDigitsSetTheColourAndOtherEntriesLeaveIt()
         Form.HexToColor.Text = "1A2B3"
+        AssertBoxes("FF000000", "0", "0", "0")
+        Form.HexToColor.Text = "1A2-3C"
         AssertBoxes("FF000000", "0", "0", "0")
         Form.HexToColor.Text = "1A2B3C"
         AssertBoxes("FF1A2B3C", "26", "43", "60")
+        Form.HexToColor.Text = "4D5E6F70"
+        Assert.That(Form.HexToColor.Text, Iz.EqualTo("4D5E6F"))
+        AssertBoxes("FF4D5E6F", "77", "94", "111")
     End Sub
 
     <Test>
