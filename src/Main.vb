@@ -424,7 +424,8 @@ Public Class Main
     End Sub
 
     Private Sub WCComboColors_SelectedIndexChanged(sender As Object, e As EventArgs) Handles WCComboColors.SelectedIndexChanged
-        ' Clears the shown text after a pick so the box is empty again.
+        ' Applies the picked entry's hex, then clears the shown text so the box is empty again.
+        If WCComboColors.SelectedIndex >= 0 Then ColorBox.BackColor = Color.FromArgb(Convert.ToInt32(WCComboColors.SelectedItem, 16))
         WCComboColors.ResetText()
         NormalText.ForeColor = ColorBox.BackColor
     End Sub

@@ -157,9 +157,10 @@ Public Class ColorizerTests
         Assert.That(Answer("OK", AddressOf Form.Button1.PerformClick), Iz.EqualTo(1), "taken name")
         Assert.That(Form.WCComboColors.Items.Cast(Of Object)(), Iz.EqualTo({"FF00FF00"}))
 
-        Form.NormalText.ForeColor = Color.Blue
+        Form.HexToColor.Text = "0000FF"
         Form.WCComboColors.SelectedIndex = 0
         Assert.That(Form.WCComboColors.Text, Iz.Empty)
+        AssertBoxes("FF00FF00", "0", "255", "0")
         Assert.That(Form.NormalText.ForeColor.ToArgb(), Iz.EqualTo(Color.Lime.ToArgb()))
         Assert.That(Answer("OK", AddressOf Form.Button2.PerformClick), Iz.EqualTo(1), "nothing to delete")
     End Sub
