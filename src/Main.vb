@@ -448,8 +448,9 @@ Public Class Main
                 DAMAGE.Text = DAMAGE1 & " - " & DAMAGE2
                 ' DPS is the middle of the range divided by the cooldown. With the defaults 5, 3,
                 ' 5 and 1.5 the range is 8 - 20 and DPS is 14 / 1.5 = 9.33. A cooldown of 0 gives
-                ' Infinity, or NaN when both ends are 0, and throws nothing.
-                DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
+                ' Infinity, or NaN when both ends are 0, and throws nothing. While the cooldown is
+                ' not a number, as when it is cleared, DPS is left as it is.
+                If IsNumeric(COOLDOWNX.Text) Then DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
 
             End If
         End If
@@ -466,7 +467,7 @@ Public Class Main
                 DAMAGE1 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text)
                 DAMAGE2 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text) * Val(SIDESPERDICE.Text)
                 DAMAGE.Text = DAMAGE1 & " - " & DAMAGE2
-                DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
+                If IsNumeric(COOLDOWNX.Text) Then DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
 
             End If
         End If
@@ -482,7 +483,7 @@ Public Class Main
                 DAMAGE1 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text)
                 DAMAGE2 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text) * Val(SIDESPERDICE.Text)
                 DAMAGE.Text = DAMAGE1 & " - " & DAMAGE2
-                DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
+                If IsNumeric(COOLDOWNX.Text) Then DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
 
             End If
         End If
@@ -497,7 +498,7 @@ Public Class Main
                 DAMAGE1 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text)
                 DAMAGE2 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text) * Val(SIDESPERDICE.Text)
                 DAMAGE.Text = DAMAGE1 & " - " & DAMAGE2
-                DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
+                If IsNumeric(COOLDOWNX.Text) Then DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
 
             End If
         End If
@@ -512,7 +513,7 @@ Public Class Main
                 DAMAGE1 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text)
                 DAMAGE2 = Val(BASEDAMAGE.Text) + Val(NUMBEROFDICE.Text) * Val(SIDESPERDICE.Text)
                 DAMAGE.Text = DAMAGE1 & " - " & DAMAGE2
-                DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
+                If IsNumeric(COOLDOWNX.Text) Then DPS.Text = ((CDbl(DAMAGE1) + CDbl(DAMAGE2)) / 2 / COOLDOWNX.Text)
 
             End If
         End If

@@ -24,13 +24,17 @@ Public Class DamageCalculatorTests
     End Sub
 
     <Test>
-    Public Sub ZeroCooldownGivesInfinityOrNaN()
+    Public Sub ZeroCooldownGivesInfinityOrNaNAndAClearedOneKeepsDps()
         Form.COOLDOWNX.Value = 0
         Raise(Form.CALCTIMER, "OnTick", EventArgs.Empty)
         Assert.That(Form.DPS.Text, Iz.EqualTo("Infinity"))
         Form.Button3.PerformClick()
         Raise(Form.CALCTIMER, "OnTick", EventArgs.Empty)
         Assert.That(Form.DPS.Text, Iz.EqualTo("NaN"))
+        Form.COOLDOWNX.Controls.OfType(Of TextBox)().Single().Text = ""
+        Form.BASEDAMAGE.Value = 7
+        Raise(Form.CALCTIMER, "OnTick", EventArgs.Empty)
+        Assert.That({Form.DAMAGE.Text, Form.DPS.Text}, Iz.EqualTo({"7 - 7", "NaN"}))
     End Sub
 
     <Test>
