@@ -334,6 +334,8 @@ Public Class Main
         GP.CopyFromScreen(New System.Drawing.Point(MousePosition.X, MousePosition.Y), New System.Drawing.Point(0, 0), BitImage.Size)
         'TRANSFER PIXLE COLOR
         Dim PixleColor As Color = BitImage.GetPixel(0, 0)
+        GP.Dispose()
+        BitImage.Dispose()
         ' Setting ColorBox fires BackColorChanged, which refreshes the hex and RGB boxes.
         ColorBox.BackColor = PixleColor
         Redtxt.Text = PixleColor.R
