@@ -293,8 +293,8 @@ Public Class Main
     '=============================Version BUTTONS====================================
 
     Private Sub VersionButton_Click(sender As Object, e As EventArgs) Handles VersionButton.Click
-        ' The relative path resolves against the current working directory; a missing file throws.
-        Dim sr As New System.IO.StreamReader("Version.txt")
+        ' The file is read from the program's own folder, whatever the working directory.
+        Dim sr As New System.IO.StreamReader(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Version.txt"))
         HelpText.Text = sr.ReadToEnd()
         sr.Close()
         HelpText.ForeColor = Color.Black
@@ -373,9 +373,8 @@ Public Class Main
     '=============================Version ForLoc====================================
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles VERLOC.Click
-        ' The shell opens the file with its associated program; the name is relative to the
-        ' working directory.
-        System.Diagnostics.Process.Start("Version.txt")
+        ' The shell opens the file in the program's own folder with its associated program.
+        System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Version.txt"))
     End Sub
 
     '=============================CREDIT====================================

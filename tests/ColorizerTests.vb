@@ -125,9 +125,10 @@ Public Class ColorizerTests
 
     <Test>
     Public Sub VersionShowsVersionTxt()
-        Environment.CurrentDirectory = TestContext.CurrentContext.TestDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Form.VersionButton.PerformClick()
-        Assert.That(Form.HelpText.Text.Trim(), Iz.EqualTo(IO.File.ReadAllText("Version.txt").Trim()))
+        Dim versionFile As String = IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "Version.txt")
+        Assert.That(Form.HelpText.Text.Trim(), Iz.EqualTo(IO.File.ReadAllText(versionFile).Trim()))
     End Sub
 
     <Test>
