@@ -11,7 +11,7 @@ Public Class Main
     Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Keys) As Integer
 
     ''' <summary>
-    ''' Maps a name typed in WCComboColors to the HexColor text at that moment; only Button1_Click_2
+    ''' Maps a name typed in WCComboColors to the HexColor text at that moment; only Button1_Click
     ''' writes to it.
     ''' </summary>
     Dim HASHTABLE As New Hashtable
@@ -51,7 +51,7 @@ Public Class Main
 
     '=============================CHOOSING AND CHANING COLOR====================================
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Color1Button.Click
+    Private Sub Color1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Color1Button.Click
 
         'To set color in ColorBox to the chosen color from color dialog
         If Color1Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -372,7 +372,7 @@ Public Class Main
 
     '=============================Version ForLoc====================================
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles VERLOC.Click
+    Private Sub VERLOC_Click(sender As Object, e As EventArgs) Handles VERLOC.Click
         ' The shell opens the file in the program's own folder with its associated program.
         System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Version.txt"))
     End Sub
@@ -387,7 +387,7 @@ Public Class Main
 
     '=== WARCRAFT QUICK COLORS/AND HEX TO COLOR ===
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Get the box name and hexcode
         If WCComboColors.Text.Length = 0 Then
             ' Button1 and Button2 are hidden by the designer, so the add and delete handlers run
@@ -407,7 +407,7 @@ Public Class Main
 
         End If
     End Sub
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'Delete added things from combobox
         If WCComboColors.Text.Length = 0 Then
             MsgBox("Please select a color to delete")
