@@ -561,10 +561,7 @@ Public Class Main
     End Sub
 
     Private Sub FOLDERLOC_Click(sender As Object, e As EventArgs) Handles FOLDERLOC.Click
-        Dim folders(0) As String
-        folders(0) = AppDomain.CurrentDomain.BaseDirectory
-        ' Path.Combine with one element returns it as is, and the shell opens that folder in
-        ' Explorer.
-        System.Diagnostics.Process.Start(System.IO.Path.Combine(folders))
+        ' The shell opens the program's own folder.
+        System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory)
     End Sub
 End Class
