@@ -331,7 +331,7 @@ Public Class Main
         ' coordinates, to (0, 0).
         Dim BitImage As Bitmap = New Bitmap(1, 1)
         Dim GP As Graphics = Graphics.FromImage(BitImage)
-        GP.CopyFromScreen(New System.Drawing.Point(MousePosition.X, MousePosition.Y), New System.Drawing.Point(0, 0), BitImage.Size)
+        GP.CopyFromScreen(MousePosition, New System.Drawing.Point(0, 0), BitImage.Size)
         'TRANSFER PIXLE COLOR
         Dim PixleColor As Color = BitImage.GetPixel(0, 0)
         GP.Dispose()
