@@ -1,5 +1,6 @@
 ''' <summary>
-''' Borderless help window with no taskbar button or icon; layout lives in InitializeComponent.
+''' Borderless window with no taskbar button or icon that PickColor_Click shows as the picking
+''' overlay; layout lives in InitializeComponent.
 ''' </summary>
 Public Class PickerMain
 
